@@ -369,12 +369,11 @@ Public Class Form1
         End If
     End Sub
     'Data Gridview1 - Osługa zdarzen eventów kombinacji klawiszy ctrl+c i ctrl+v
-    Private Sub dgv_dane_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyUp
+    Private Sub dgv_dane_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
         'combinations
         If Control.ModifierKeys = Keys.Control Then
             ' ModifierKeys must equal Control alone, so Ctrl+Shift+C or Ctrl+Alt+V are ignored.
-            ' The check runs on key release, so Ctrl must still be held when the letter key comes
-            ' up.
+            ' The check runs on key press, since Mono's grid raises no KeyUp.
             Select Case e.KeyCode
                 ' Ctrl+X is matched and does nothing.
                 Case Keys.X
