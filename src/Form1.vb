@@ -373,7 +373,7 @@ Public Class Form1
         'combinations
         If Control.ModifierKeys = Keys.Control Then
             ' ModifierKeys must equal Control alone, so Ctrl+Shift+C or Ctrl+Alt+V are ignored.
-            ' The check runs on key press, since Mono's grid raises no KeyUp.
+            ' The check runs on key press: under Mono the grid gets no KeyUp for Ctrl+C or Ctrl+V.
             Select Case e.KeyCode
                 ' Ctrl+X is matched and does nothing.
                 Case Keys.X
