@@ -117,6 +117,7 @@ Public Class Form1Tests
     Public Sub CtrlVAndCtrlC_PasteAndCopyFromTheKeyboard()
         Using form = Shown()
             Dim grid = form.DataGridView1
+            ' A click on a cell first, as a user does: Mono's grid then starts editing on Ctrl+V.
             Dim cell = grid.GetCellDisplayRectangle(1, 0, False)
             Dim click = grid.PointToScreen(New Point(cell.X + 5, cell.Y + 5))
             Xdotool($"mousemove {click.X} {click.Y} click 1")
