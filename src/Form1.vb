@@ -19,11 +19,17 @@ Public Class Form1
             ' Keeps the actual values in column 0 and clears the forecasts and squared errors.
             For i = 0 To DataGridView1.Rows.Count - 1
                 DataGridView1.Rows(i).Cells(1).Value = Nothing
-                DataGridView1.Rows(i).Cells(2).Value = Nothing
+                ' Before the first calculation the grid has no E^2 column.
+                If DataGridView1.ColumnCount = 3 Then
+                    DataGridView1.Rows(i).Cells(2).Value = Nothing
+                End If
             Next
-            ' With the placeholder back, Count - 2 is the row just above it. After a calculation
-            ' that row is the E^2 total row.
-            DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 2)
+            ' With the placeholder back, Count - 2 is the row just above it. It is removed only when
+            ' it is the E^2 total row left by a calculation: red, with no Dane.
+            If DataGridView1.ColumnCount = 3 AndAlso DataGridView1.Rows.Count > 1 AndAlso DataGridView1.Rows(DataGridView1.Rows.Count - 2).Cells(2).Style.BackColor = Color.Red AndAlso
+                DataGridView1.Rows(DataGridView1.Rows.Count - 2).Cells(0).Value = Nothing Then
+                DataGridView1.Rows.RemoveAt(DataGridView1.Rows.Count - 2)
+            End If
         Else
             DataGridView1.Rows.Clear()
         End If
@@ -71,7 +77,12 @@ Public Class Form1
             prognozy_suma = prognozy_suma + DataGridView1.Rows(w).Cells(2).Value
         Next
         '----------------------dodaje zakres poniżej prognozy---------
-        DataGridView1.Rows.Add()
+        ' The total row of an earlier calculation, red and with no Dane or Prognozy, is reused, so
+        ' it is not counted as a row with no data and no forecast.
+        If DataGridView1.Rows.Count = 0 OrElse DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(2).Style.BackColor <> Color.Red OrElse
+            DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Value <> Nothing OrElse DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(1).Value <> Nothing Then
+            DataGridView1.Rows.Add()
+        End If
         DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(2).Value = prognozy_suma
         DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(2).Style.BackColor = Color.Red
 
@@ -184,10 +195,10 @@ Public Class Form1
                         For i = 0 To linie.Length - 1
                             If linie(i) <> "" Then
                                 ' Rows.Count - 2 is the last row above the new-row placeholder.
-                                ' Missing rows are added so that line i lands in row i. A blank
-                                ' line still advances i and leaves that row's cell as it was.
+                                ' Missing rows, blank lines' rows included, are added so that line
+                                ' i lands in row i. A blank line leaves that row's cell as it was.
                                 If (DataGridView1.Rows.Count - 2) < i Then
-                                    DataGridView1.Rows.Add()
+                                    DataGridView1.Rows.Add(i - (DataGridView1.Rows.Count - 2))
                                     DataGridView1.Rows(i).Cells(kolumna_int).Value = linie(i)
                                 Else
                                     DataGridView1.Rows(i).Cells(kolumna_int).Value = linie(i)
@@ -215,7 +226,7 @@ Public Class Form1
                                 ' Line i goes to row i + wciecie, so with wciecie 3 the first line
                                 ' fills row 3.
                                 If (DataGridView1.Rows.Count - 2) < i + wciecie Then
-                                    DataGridView1.Rows.Add()
+                                    DataGridView1.Rows.Add(CInt(i + wciecie - (DataGridView1.Rows.Count - 2)))
                                     DataGridView1.Rows(i + wciecie).Cells(kolumna_int).Value = linie(i)
                                 Else
                                     DataGridView1.Rows(i + wciecie).Cells(kolumna_int).Value = linie(i)
@@ -227,11 +238,11 @@ Public Class Form1
                         For i = 0 To linie.Length - 1
                             If linie(i) <> "" Then
                                 ' Each line is split on tabs: the first field goes to column 0 and
-                                ' the second to column 1. A line with no tab has no second field,
-                                ' and tabulator(1) throws.
+                                ' the second to column 1. A line with no tab leaves column 1 empty.
                                 Dim tabulator As String() = linie(i).Split(New String() {vbTab}, StringSplitOptions.None)
+                                ReDim Preserve tabulator(1)
                                 If (DataGridView1.Rows.Count - 2) < i Then
-                                    DataGridView1.Rows.Add()
+                                    DataGridView1.Rows.Add(i - (DataGridView1.Rows.Count - 2))
                                     DataGridView1.Rows(i).Cells(0).Value = tabulator(0)
                                     DataGridView1.Rows(i).Cells(1).Value = tabulator(1)
                                 Else
@@ -301,7 +312,7 @@ Public Class Form1
                                 For i = 0 To linie.Length - 1
                                     If linie(i) <> "" Then
                                         If (DataGridView1.Rows.Count - 2) < i Then
-                                            DataGridView1.Rows.Add()
+                                            DataGridView1.Rows.Add(i - (DataGridView1.Rows.Count - 2))
                                             DataGridView1.Rows(i).Cells(kolumna_int).Value = linie(i)
                                         Else
                                             DataGridView1.Rows(i).Cells(kolumna_int).Value = linie(i)
@@ -325,7 +336,7 @@ Public Class Form1
                                 For i = 0 To linie.Length - 1
                                     If linie(i) <> "" Then
                                         If (DataGridView1.Rows.Count - 2) < i + wciecie Then
-                                            DataGridView1.Rows.Add()
+                                            DataGridView1.Rows.Add(CInt(i + wciecie - (DataGridView1.Rows.Count - 2)))
                                             DataGridView1.Rows(i + wciecie).Cells(kolumna_int).Value = linie(i)
                                         Else
                                             DataGridView1.Rows(i + wciecie).Cells(kolumna_int).Value = linie(i)
@@ -337,8 +348,9 @@ Public Class Form1
                                 For i = 0 To linie.Length - 1
                                     If linie(i) <> "" Then
                                         Dim tabulator As String() = linie(i).Split(New String() {vbTab}, StringSplitOptions.None)
+                                        ReDim Preserve tabulator(1)
                                         If (DataGridView1.Rows.Count - 2) < i Then
-                                            DataGridView1.Rows.Add()
+                                            DataGridView1.Rows.Add(i - (DataGridView1.Rows.Count - 2))
                                             DataGridView1.Rows(i).Cells(0).Value = tabulator(0)
                                             DataGridView1.Rows(i).Cells(1).Value = tabulator(1)
                                         Else
@@ -407,7 +419,7 @@ Public Class Form1
                                         For i = 0 To linie.Length - 1
                                             If linie(i) <> "" Then
                                                 If (DataGridView1.Rows.Count - 2) < i Then
-                                                    DataGridView1.Rows.Add()
+                                                    DataGridView1.Rows.Add(i - (DataGridView1.Rows.Count - 2))
                                                     DataGridView1.Rows(i).Cells(kolumna_int).Value = linie(i)
                                                 Else
                                                     DataGridView1.Rows(i).Cells(kolumna_int).Value = linie(i)
@@ -431,7 +443,7 @@ Public Class Form1
                                         For i = 0 To linie.Length - 1
                                             If linie(i) <> "" Then
                                                 If (DataGridView1.Rows.Count - 2) < i + wciecie Then
-                                                    DataGridView1.Rows.Add()
+                                                    DataGridView1.Rows.Add(CInt(i + wciecie - (DataGridView1.Rows.Count - 2)))
                                                     DataGridView1.Rows(i + wciecie).Cells(kolumna_int).Value = linie(i)
                                                 Else
                                                     DataGridView1.Rows(i + wciecie).Cells(kolumna_int).Value = linie(i)
@@ -443,8 +455,9 @@ Public Class Form1
                                         For i = 0 To linie.Length - 1
                                             If linie(i) <> "" Then
                                                 Dim tabulator As String() = linie(i).Split(New String() {vbTab}, StringSplitOptions.None)
+                                                ReDim Preserve tabulator(1)
                                                 If (DataGridView1.Rows.Count - 2) < i Then
-                                                    DataGridView1.Rows.Add()
+                                                    DataGridView1.Rows.Add(i - (DataGridView1.Rows.Count - 2))
                                                     DataGridView1.Rows(i).Cells(0).Value = tabulator(0)
                                                     DataGridView1.Rows(i).Cells(1).Value = tabulator(1)
                                                 Else

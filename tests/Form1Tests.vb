@@ -46,6 +46,11 @@ Public Class Form1Tests
             ' Only the ex-post forecasts, rows 3 to 7, are shaded.
             Dim shaded = Enumerable.Range(0, 10).Where(Function(r) form.DataGridView1.Rows(r).Cells(1).Style.BackColor = Color.SkyBlue)
             Assert.Equal({3, 4, 5, 6, 7}, shaded)
+            ' A second Oblicz reuses the total row and gives the same results.
+            form.Button1.PerformClick()
+            Assert.Equal(New Object() {Nothing, Nothing, Nothing, 1.0, 1.0, 4.0, 1.0, 1.0, Nothing, Nothing, 8.0}, Column(form, 2))
+            Assert.Equal(1.2649110640673518 / 14.8 * 100, CDbl(form.Label3.Text), 10)
+            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Mape_dlaProg.Text), 10)
         End Using
     End Sub
 
@@ -53,8 +58,18 @@ Public Class Form1Tests
     Public Sub Zeruj_KeepsDaneOnlyWhenTicked()
         Using form = Shown()
             Fill(form, Dane, Prognozy)
+            form.CheckBox1.Checked = True
+            ' Before any Oblicz there is no E^2 column and no total row, so every value of Dane stays.
+            form.Button2.PerformClick()
+            Assert.Equal(Dane, Column(form, 0))
+            form.CheckBox1.Checked = False
+            form.Button2.PerformClick()
+
+            Fill(form, Dane, Prognozy)
             form.Button1.PerformClick()
             form.CheckBox1.Checked = True
+            form.Button2.PerformClick()
+            ' A second reset finds no total row to remove.
             form.Button2.PerformClick()
             Assert.Equal(Dane, Column(form, 0))
             Assert.All(Column(form, 1), Sub(v) Assert.Null(v))
@@ -121,14 +136,14 @@ Public Class Form1Tests
             Dim cell = grid.GetCellDisplayRectangle(1, 0, False)
             Dim click = grid.PointToScreen(New Point(cell.X + 5, cell.Y + 5))
             Xdotool($"mousemove {click.X} {click.Y} click 1")
-            Clipboard.SetText("7;8;9")
+            Clipboard.SetText("7;;9")
             Xdotool("keydown ctrl")
             ' ";" splits the text; 5 is no column, so the prompt comes again; 1 with an indent of 2
-            ' puts the pieces into Prognozy from row 2 on.
+            ' puts the pieces into Prognozy from row 2 on, and the empty piece leaves row 3 empty.
             Dim prompts = Answering({";", "5", "1", "2"}, Sub() Xdotool("key v"))
             Xdotool("keyup ctrl")
             Assert.Equal(4, prompts)
-            Assert.Equal(New Object() {Nothing, Nothing, "7", "8", "9"}, Column(form, 1))
+            Assert.Equal(New Object() {Nothing, Nothing, "7", Nothing, "9"}, Column(form, 1))
 
             ' Mono's grid copies its current cell by itself, so none is current here.
             grid.CancelEdit()
@@ -139,11 +154,11 @@ Public Class Form1Tests
             Xdotool("key c")
             Xdotool("keyup ctrl")
             Assert.Equal("unchanged", Clipboard.GetText())
-            grid.CurrentCell = grid.Rows(3).Cells(1)
+            grid.CurrentCell = grid.Rows(4).Cells(1)
             Xdotool("keydown ctrl")
             Xdotool("key c")
             Xdotool("keyup ctrl")
-            Assert.Equal("8", Clipboard.GetText())
+            Assert.Equal("9", Clipboard.GetText())
         End Using
     End Sub
 
@@ -151,7 +166,8 @@ Public Class Form1Tests
     Public Sub Drop_AcceptsTextOnlyAndFillsTheGrid()
         Using form = Shown()
             Dim grid = form.DataGridView1
-            Dim text As New DataObject(DataFormats.Text, "1" & vbTab & "2" & Environment.NewLine & "3" & vbTab & "4")
+            ' A blank line leaves its row empty, and a line with no tab fills column 0 only.
+            Dim text As New DataObject(DataFormats.Text, String.Join(Environment.NewLine, "1" & vbTab & "2", "", "3" & vbTab & "4", "5"))
             Dim enter As New DragEventArgs(text, 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
             Invoke(grid, "OnDragEnter", enter)
             Assert.Equal(DragDropEffects.Copy, enter.Effect)
@@ -160,8 +176,8 @@ Public Class Form1Tests
             Assert.Equal(DragDropEffects.None, picture.Effect)
 
             Assert.Equal(1, Answering({"2"}, Sub() Invoke(grid, "OnDragDrop", enter)))
-            Assert.Equal(New Object() {"1", "3"}, Column(form, 0))
-            Assert.Equal(New Object() {"2", "4"}, Column(form, 1))
+            Assert.Equal(New Object() {"1", Nothing, "3", "5"}, Column(form, 0))
+            Assert.Equal(New Object() {"2", Nothing, "4", Nothing}, Column(form, 1))
         End Using
     End Sub
 
