@@ -269,8 +269,10 @@ Public Class Form1
     'Data Gridview1 - menu kontekstowe wzklej i kopiuj    
     Private Sub DataGridView1_MouseUp(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            ' A new menu and new handlers are built on every right click.
+            ' A new menu and new handlers are built on every right click, and the menu is disposed
+            ' once it has closed.
             Dim ctxtMenu As New ContextMenuStrip
+            AddHandler ctxtMenu.Closed, Sub() ctxtMenu.Dispose()
             Dim pasteMenu As ToolStripItem
             pasteMenu = ctxtMenu.Items.Add("Wklej")
             'tags allow us to determine which menu items is chosen
