@@ -383,7 +383,7 @@ Public Class Form1
         End If
     End Sub
     'Data Gridview1 - Osługa zdarzen eventów kombinacji klawiszy ctrl+c i ctrl+v
-    Private Sub dgv_dane_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
+    Private Sub DataGridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
         'combinations
         If Control.ModifierKeys = Keys.Control Then
             ' ModifierKeys must equal Control alone, so Ctrl+Shift+C or Ctrl+Alt+V are ignored.
