@@ -25,7 +25,7 @@ Partial Class Form1
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
-        Me.Mape_dlaProg = New System.Windows.Forms.Label()
+        Me.Rmse_dlaProg = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
@@ -71,14 +71,14 @@ Partial Class Form1
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "https://www.forecast-errors.example"
         '
-        'Mape_dlaProg
+        'Rmse_dlaProg
         '
-        Me.Mape_dlaProg.AutoSize = True
-        Me.Mape_dlaProg.Location = New System.Drawing.Point(798, 24)
-        Me.Mape_dlaProg.Name = "Mape_dlaProg"
-        Me.Mape_dlaProg.Size = New System.Drawing.Size(13, 13)
-        Me.Mape_dlaProg.TabIndex = 83
-        Me.Mape_dlaProg.Text = "0"
+        Me.Rmse_dlaProg.AutoSize = True
+        Me.Rmse_dlaProg.Location = New System.Drawing.Point(798, 24)
+        Me.Rmse_dlaProg.Name = "Rmse_dlaProg"
+        Me.Rmse_dlaProg.Size = New System.Drawing.Size(13, 13)
+        Me.Rmse_dlaProg.TabIndex = 83
+        Me.Rmse_dlaProg.Text = "0"
         '
         'Label8
         '
@@ -343,7 +343,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.LinkLabel1)
-        Me.Controls.Add(Me.Mape_dlaProg)
+        Me.Controls.Add(Me.Rmse_dlaProg)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.DataGridView2)
@@ -370,7 +370,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Mape_dlaProg As System.Windows.Forms.Label
+    Friend WithEvents Rmse_dlaProg As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView

@@ -37,7 +37,7 @@ Public Class Form1
         RMSE.Text = "0"
         Label3.Text = "0"
         ipw.Text = "0"
-        Mape_dlaProg.Text = "0"
+        Rmse_dlaProg.Text = "0"
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -144,7 +144,7 @@ Public Class Form1
         '-------podstawienie--------------------------------------------------
         Label3.Text = RMSE.Text / sumaC * 100
         ' Same ratio, taken against the mean ex-ante forecast held in sumaB.
-        Mape_dlaProg.Text = RMSE.Text / sumaB * 100
+        Rmse_dlaProg.Text = RMSE.Text / sumaB * 100
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -155,8 +155,8 @@ Public Class Form1
         ' Stores the label texts as shown, not the numbers.
         DataGridView2.Rows(DataGridView2.Rows.Count - 1).Cells(1).Value = MSE.Text
         DataGridView2.Rows(DataGridView2.Rows.Count - 1).Cells(2).Value = RMSE.Text
-        ' Column 3 is the ex-ante column and takes Mape_dlaProg. Column 4, ex-post, takes Label3.
-        DataGridView2.Rows(DataGridView2.Rows.Count - 1).Cells(3).Value = Mape_dlaProg.Text & " %"
+        ' Column 3 is the ex-ante column and takes Rmse_dlaProg. Column 4, ex-post, takes Label3.
+        DataGridView2.Rows(DataGridView2.Rows.Count - 1).Cells(3).Value = Rmse_dlaProg.Text & " %"
         DataGridView2.Rows(DataGridView2.Rows.Count - 1).Cells(4).Value = Label3.Text & " %"
     End Sub
 

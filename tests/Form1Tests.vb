@@ -42,7 +42,7 @@ Public Class Form1Tests
             Assert.Equal("1.6", form.MSE.Text)
             Assert.Equal("1.26491106406735", form.RMSE.Text)
             Assert.Equal(1.2649110640673518 / 14.8 * 100, CDbl(form.Label3.Text), 10)
-            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Mape_dlaProg.Text), 10)
+            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Rmse_dlaProg.Text), 10)
             ' Only the ex-post forecasts, rows 3 to 7, are shaded.
             Dim shaded = Enumerable.Range(0, 10).Where(Function(r) form.DataGridView1.Rows(r).Cells(1).Style.BackColor = Color.SkyBlue)
             Assert.Equal({3, 4, 5, 6, 7}, shaded)
@@ -50,7 +50,7 @@ Public Class Form1Tests
             form.Button1.PerformClick()
             Assert.Equal(New Object() {Nothing, Nothing, Nothing, 1.0, 1.0, 4.0, 1.0, 1.0, Nothing, Nothing, 8.0}, Column(form, 2))
             Assert.Equal(1.2649110640673518 / 14.8 * 100, CDbl(form.Label3.Text), 10)
-            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Mape_dlaProg.Text), 10)
+            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Rmse_dlaProg.Text), 10)
         End Using
     End Sub
 
@@ -74,7 +74,7 @@ Public Class Form1Tests
             Assert.Equal(Dane, Column(form, 0))
             Assert.All(Column(form, 1), Sub(v) Assert.Null(v))
             Assert.All(Column(form, 2), Sub(v) Assert.Null(v))
-            Assert.Equal({"0", "0", "0", "0", "0"}, {form.MSE.Text, form.RMSE.Text, form.Label3.Text, form.ipw.Text, form.Mape_dlaProg.Text})
+            Assert.Equal({"0", "0", "0", "0", "0"}, {form.MSE.Text, form.RMSE.Text, form.Label3.Text, form.ipw.Text, form.Rmse_dlaProg.Text})
 
             form.CheckBox1.Checked = False
             form.Button2.PerformClick()
@@ -91,7 +91,7 @@ Public Class Form1Tests
                 Fill(form, Dane, Prognozy.Take(9).Concat({last}).ToArray())
                 form.Button1.PerformClick()
                 form.Button3.PerformClick()
-                saved.Add({saved.Count + 1, form.MSE.Text, form.RMSE.Text, form.Mape_dlaProg.Text & " %", form.Label3.Text & " %"})
+                saved.Add({saved.Count + 1, form.MSE.Text, form.RMSE.Text, form.Rmse_dlaProg.Text & " %", form.Label3.Text & " %"})
             Next
             Assert.NotEqual(saved(0)(3), saved(1)(3))
             For Each row As DataGridViewRow In form.DataGridView2.Rows
@@ -112,7 +112,7 @@ Public Class Form1Tests
             ' Empty pasted cells count as missing values.
             form.Button1.PerformClick()
             Assert.Equal("1.6", form.MSE.Text)
-            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Mape_dlaProg.Text), 10)
+            Assert.Equal(1.2649110640673518 / 19.5 * 100, CDbl(form.Rmse_dlaProg.Text), 10)
         End Using
     End Sub
 
