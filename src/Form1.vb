@@ -4,8 +4,6 @@
 ''' </summary>
 Public Class Form1
 
-    Private wciecie As String
-
     ''' <summary>
     ''' Resets the grid and the result labels. When the checkbox is ticked, the actual values are
     ''' kept.
@@ -166,7 +164,6 @@ Public Class Form1
     End Sub
     'Data Grid View - rozne funkcje
     Private Sub DataGridView1_DragEnter(sender As Object, e As DragEventArgs) Handles DataGridView1.DragEnter
-        Dim strarray As String() = e.Data.GetFormats()
         ' Only text drops are accepted; any other data is refused.
         If (e.Data.GetDataPresent("Text")) Then
             e.Effect = DragDropEffects.Copy
@@ -189,7 +186,6 @@ Public Class Form1
                 ' A fractional answer such as 1.5 passes this range check but matches no branch
                 ' below, so nothing is inserted.
                 If kolumna <> "" And kolumna >= 0 And kolumna <= 2 Then
-                    Dim tablica As List(Of Double) = New List(Of Double)
                     If kolumna = 0 Then
                         Dim kolumna_int = Convert.ToInt32(kolumna)
                         For i = 0 To linie.Length - 1
@@ -308,7 +304,6 @@ Public Class Form1
                     Dim kolumna As String = InputBox("W którą kolumnę chcesz wstawić nowe dane? " & vbCrLf & "0-pierwsza kolumna z lewej" & vbCrLf & "1-druga kolumna z lewej" & vbCrLf & "2-dwie kolumny." & vbCrLf)
                     If IsNumeric(kolumna) Then
                         If kolumna <> "" And kolumna >= 0 And kolumna <= 2 Then
-                            Dim tablica As List(Of Double) = New List(Of Double)
                             If kolumna = 0 Then
                                 Dim kolumna_int = Convert.ToInt32(kolumna)
                                 For i = 0 To linie.Length - 1
@@ -415,7 +410,6 @@ Public Class Form1
                             Dim kolumna As String = InputBox("W którą kolumnę chcesz wstawić nowe dane? " & vbCrLf & "0-pierwsza kolumna z lewej" & vbCrLf & "1-druga kolumna z lewej" & vbCrLf & "2-dwie kolumny." & vbCrLf)
                             If IsNumeric(kolumna) Then
                                 If kolumna <> "" And kolumna >= 0 And kolumna <= 2 Then
-                                    Dim tablica As List(Of Double) = New List(Of Double)
                                     If kolumna = 0 Then
                                         Dim kolumna_int = Convert.ToInt32(kolumna)
                                         For i = 0 To linie.Length - 1
